@@ -1,0 +1,38 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class Form2Tests
+
+    <Fact>
+    Public Sub StartMakesForm2TheMainWindowAndOpensIt()
+        Dim app As New X32_or_X64.My.MyApplication()
+        Dim opened As Form = Nothing
+        Dim closeOpened As EventHandler = Sub(sender, e)
+                                              If opened Is Nothing AndAlso Application.OpenForms.Count > 0 Then
+                                                  opened = Application.OpenForms(0)
+                                                  Assert.True(opened.Visible)
+                                                  opened.Close()
+                                              End If
+                                          End Sub
+        AddHandler Application.Idle, closeOpened
+        Try
+            app.Run(New String() {})
+        Finally
+            RemoveHandler Application.Idle, closeOpened
+        End Try
+        Assert.IsType(Of X32_or_X64.Form2)(opened)
+    End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheModelessWindow()
+        Dim about As New X32_or_X64.Form2()
+        Try
+            about.Show()
+            about.CloseButton2.PerformClick()
+            Assert.True(about.IsDisposed)
+        Finally
+            about.Dispose()
+        End Try
+    End Sub
+
+End Class
