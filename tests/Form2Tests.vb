@@ -7,10 +7,11 @@ Public Class Form2Tests
     Public Sub StartMakesForm2TheMainWindowAndOpensIt()
         Dim app As New X32_or_X64.My.MyApplication()
         Dim opened As Form = Nothing
+        Dim openedVisible As Boolean = False
         Dim closeOpened As EventHandler = Sub(sender, e)
                                               If opened Is Nothing AndAlso Application.OpenForms.Count > 0 Then
                                                   opened = Application.OpenForms(0)
-                                                  Assert.True(opened.Visible)
+                                                  openedVisible = opened.Visible
                                                   opened.Close()
                                               End If
                                           End Sub
@@ -21,6 +22,7 @@ Public Class Form2Tests
             RemoveHandler Application.Idle, closeOpened
         End Try
         Assert.IsType(Of X32_or_X64.Form2)(opened)
+        Assert.True(openedVisible)
     End Sub
 
     <Fact>
