@@ -22,52 +22,52 @@ Partial Class Form2
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.VersionLabel2 = New System.Windows.Forms.Label
-        Me.CloseButton2 = New System.Windows.Forms.Button
-        Me.CopyrightLabel2 = New System.Windows.Forms.Label
-        Me.DescriptionLabel2 = New System.Windows.Forms.Label
+        Me.DescriptionLabel = New System.Windows.Forms.Label
+        Me.CloseButton = New System.Windows.Forms.Button
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.ProgrammedByLabel = New System.Windows.Forms.Label
         Me.WebsiteLink = New System.Windows.Forms.LinkLabel
-        Me.TitleLabel2 = New System.Windows.Forms.Label
-        Me.CompanyLabel2 = New System.Windows.Forms.Label
-        Me.TrademarkLabel2 = New System.Windows.Forms.Label
+        Me.TitleLabel = New System.Windows.Forms.Label
+        Me.CopyrightLabel = New System.Windows.Forms.Label
+        Me.DistributionLabel = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
-        'VersionLabel2
+        'DescriptionLabel
         '
-        Me.VersionLabel2.AutoSize = True
-        Me.VersionLabel2.Location = New System.Drawing.Point(44, 74)
-        Me.VersionLabel2.Name = "Label4"
-        Me.VersionLabel2.Size = New System.Drawing.Size(111, 13)
-        Me.VersionLabel2.TabIndex = 32
-        Me.VersionLabel2.Text = "Checks the Processor"
+        Me.DescriptionLabel.AutoSize = True
+        Me.DescriptionLabel.Location = New System.Drawing.Point(44, 74)
+        Me.DescriptionLabel.Name = "Label4"
+        Me.DescriptionLabel.Size = New System.Drawing.Size(111, 13)
+        Me.DescriptionLabel.TabIndex = 32
+        Me.DescriptionLabel.Text = "Checks the Processor"
         '
-        'CloseButton2
+        'CloseButton
         '
-        Me.CloseButton2.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CloseButton2.Location = New System.Drawing.Point(82, 110)
-        Me.CloseButton2.Name = "Button1"
-        Me.CloseButton2.Size = New System.Drawing.Size(35, 23)
-        Me.CloseButton2.TabIndex = 31
-        Me.CloseButton2.Text = "Close"
-        Me.CloseButton2.UseVisualStyleBackColor = True
+        Me.CloseButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CloseButton.Location = New System.Drawing.Point(82, 110)
+        Me.CloseButton.Name = "Button1"
+        Me.CloseButton.Size = New System.Drawing.Size(35, 23)
+        Me.CloseButton.TabIndex = 31
+        Me.CloseButton.Text = "Close"
+        Me.CloseButton.UseVisualStyleBackColor = True
         '
-        'CopyrightLabel2
+        'Label3
         '
-        Me.CopyrightLabel2.AutoSize = True
-        Me.CopyrightLabel2.Location = New System.Drawing.Point(32, 57)
-        Me.CopyrightLabel2.Name = "Label3"
-        Me.CopyrightLabel2.Size = New System.Drawing.Size(39, 13)
-        Me.CopyrightLabel2.TabIndex = 30
-        Me.CopyrightLabel2.Text = "Label3"
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(32, 57)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(39, 13)
+        Me.Label3.TabIndex = 30
+        Me.Label3.Text = "Label3"
         '
-        'DescriptionLabel2
+        'ProgrammedByLabel
         '
-        Me.DescriptionLabel2.AutoSize = True
-        Me.DescriptionLabel2.Location = New System.Drawing.Point(74, 57)
-        Me.DescriptionLabel2.Name = "Label2"
-        Me.DescriptionLabel2.Size = New System.Drawing.Size(93, 13)
-        Me.DescriptionLabel2.TabIndex = 29
-        Me.DescriptionLabel2.Text = "Programmed By:"
+        Me.ProgrammedByLabel.AutoSize = True
+        Me.ProgrammedByLabel.Location = New System.Drawing.Point(74, 57)
+        Me.ProgrammedByLabel.Name = "Label2"
+        Me.ProgrammedByLabel.Size = New System.Drawing.Size(93, 13)
+        Me.ProgrammedByLabel.TabIndex = 29
+        Me.ProgrammedByLabel.Text = "Programmed By:"
         '
         'WebsiteLink
         '
@@ -79,46 +79,46 @@ Partial Class Form2
         Me.WebsiteLink.TabStop = True
         Me.WebsiteLink.Text = "Go to SolteVio.com"
         '
-        'TitleLabel2
+        'TitleLabel
         '
-        Me.TitleLabel2.AutoSize = True
-        Me.TitleLabel2.Location = New System.Drawing.Point(26, 4)
-        Me.TitleLabel2.Name = "Label1"
-        Me.TitleLabel2.Size = New System.Drawing.Size(147, 13)
-        Me.TitleLabel2.TabIndex = 27
-        Me.TitleLabel2.Text = "Processor (X32 or X64) Bulild"
+        Me.TitleLabel.AutoSize = True
+        Me.TitleLabel.Location = New System.Drawing.Point(26, 4)
+        Me.TitleLabel.Name = "Label1"
+        Me.TitleLabel.Size = New System.Drawing.Size(147, 13)
+        Me.TitleLabel.TabIndex = 27
+        Me.TitleLabel.Text = "Processor (X32 or X64) Bulild"
         '
-        'CompanyLabel2
+        'CopyrightLabel
         '
-        Me.CompanyLabel2.AutoSize = True
-        Me.CompanyLabel2.Location = New System.Drawing.Point(5, 91)
-        Me.CompanyLabel2.Name = "Label5"
-        Me.CompanyLabel2.Size = New System.Drawing.Size(188, 13)
-        Me.CompanyLabel2.TabIndex = 33
-        Me.CompanyLabel2.Text = "Copyright Text https://SolteVio.com"
+        Me.CopyrightLabel.AutoSize = True
+        Me.CopyrightLabel.Location = New System.Drawing.Point(5, 91)
+        Me.CopyrightLabel.Name = "Label5"
+        Me.CopyrightLabel.Size = New System.Drawing.Size(188, 13)
+        Me.CopyrightLabel.TabIndex = 33
+        Me.CopyrightLabel.Text = "Copyright Text https://SolteVio.com"
         '
-        'TrademarkLabel2
+        'DistributionLabel
         '
-        Me.TrademarkLabel2.AutoSize = True
-        Me.TrademarkLabel2.Location = New System.Drawing.Point(-2, 41)
-        Me.TrademarkLabel2.Name = "Label6"
-        Me.TrademarkLabel2.Size = New System.Drawing.Size(203, 13)
-        Me.TrademarkLabel2.TabIndex = 34
-        Me.TrademarkLabel2.Text = "This program is 100% free to distribute, "
+        Me.DistributionLabel.AutoSize = True
+        Me.DistributionLabel.Location = New System.Drawing.Point(-2, 41)
+        Me.DistributionLabel.Name = "Label6"
+        Me.DistributionLabel.Size = New System.Drawing.Size(203, 13)
+        Me.DistributionLabel.TabIndex = 34
+        Me.DistributionLabel.Text = "This program is 100% free to distribute, "
         '
         'Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(199, 136)
-        Me.Controls.Add(Me.TrademarkLabel2)
-        Me.Controls.Add(Me.CompanyLabel2)
-        Me.Controls.Add(Me.VersionLabel2)
-        Me.Controls.Add(Me.CloseButton2)
-        Me.Controls.Add(Me.CopyrightLabel2)
-        Me.Controls.Add(Me.DescriptionLabel2)
+        Me.Controls.Add(Me.DistributionLabel)
+        Me.Controls.Add(Me.CopyrightLabel)
+        Me.Controls.Add(Me.DescriptionLabel)
+        Me.Controls.Add(Me.CloseButton)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.ProgrammedByLabel)
         Me.Controls.Add(Me.WebsiteLink)
-        Me.Controls.Add(Me.TitleLabel2)
+        Me.Controls.Add(Me.TitleLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MaximumSize = New System.Drawing.Size(205, 160)
@@ -130,12 +130,12 @@ Partial Class Form2
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents VersionLabel2 As System.Windows.Forms.Label
-    Friend WithEvents CloseButton2 As System.Windows.Forms.Button
-    Friend WithEvents CopyrightLabel2 As System.Windows.Forms.Label
-    Friend WithEvents DescriptionLabel2 As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ProgrammedByLabel As System.Windows.Forms.Label
     Friend WithEvents WebsiteLink As System.Windows.Forms.LinkLabel
-    Friend WithEvents TitleLabel2 As System.Windows.Forms.Label
-    Friend WithEvents CompanyLabel2 As System.Windows.Forms.Label
-    Friend WithEvents TrademarkLabel2 As System.Windows.Forms.Label
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents CopyrightLabel As System.Windows.Forms.Label
+    Friend WithEvents DistributionLabel As System.Windows.Forms.Label
 End Class

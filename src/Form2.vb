@@ -5,7 +5,7 @@ Public Class Form2
         System.Diagnostics.Process.Start("http://soltevio.net")
     End Sub
 
-    Private Sub CloseButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton2.Click
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         ' Needed when shown modeless; under ShowDialog the Cancel DialogResult already closes it.
         Me.Close()
     End Sub

@@ -30,7 +30,7 @@ Public Class Form2Tests
         Dim about As New X32_or_X64.Form2()
         Try
             about.Show()
-            about.CloseButton2.PerformClick()
+            about.CloseButton.PerformClick()
             Assert.True(about.IsDisposed)
         Finally
             about.Dispose()
